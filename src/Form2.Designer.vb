@@ -103,6 +103,7 @@ Partial Class Form2
         'Textbox2
         '
         Me.Textbox2.BindingEditable = True
+        Me.Textbox2.BindingField = "cust_LastName"
         Me.Textbox2.BusinessObject = Me.CustomersBO1
         Me.Textbox2.BusinessObjectEvaluated = True
         Me.Textbox2.Location = New System.Drawing.Point(91, 63)
