@@ -7,7 +7,7 @@ Public Class JobTests
         Query("TRUNCATE ""Customers""")
     End Sub
 
-    ' The rows of the Customers table, as "key|company|last name|created is set|version".
+    ' The rows that sql returns, each with its columns joined by "|".
     Private Shared Function Query(sql As String) As List(Of String)
         Dim rows As New List(Of String)
         Using connection As New NpgsqlConnection(DataLayer.ConnectionString)
@@ -21,6 +21,7 @@ Public Class JobTests
         Return rows
     End Function
 
+    ' The rows of the Customers table, as "key|company|last name|created is set|version".
     Private Shared Function Saved() As List(Of String)
         Return Query("SELECT ""cust_pk"", ""cust_Company"", ""cust_LastName"", ""cust_Created"" IS NOT NULL, ""cust_Version"" FROM ""Customers"" ORDER BY 1")
     End Function
