@@ -1,5 +1,5 @@
-' One test a job of ../shared/jobs.md, through the program's Form1 and Form2, against the local PostgreSQL database
-' (emptied before each test).
+' One test for each thing a user does with the program, through its Form1 and Form2, against the local PostgreSQL
+' database (emptied before each test).
 Public Class JobTests
 
     Public Sub New()
